@@ -256,12 +256,18 @@ Module Module1
         FileClose(6)
     End Sub
 
-    ''' <summary>A new account: the login, the memorable question and answer, no options.</summary>
+    ''' <summary>
+    ''' A new account: the login as F_access makes it (Enter in the retyped password does not make
+    ''' it), the memorable question and answer, no options.
+    ''' </summary>
     Public Sub write_new_par_file()
         Dim t As Integer
         For t = 0 To UBound(print_data)
             print_data(t) = ""
         Next
+        user_pass = F_access.T_user.Text & F_access.T_pass.Text
+        master_pass = F_access.T_pass.Text
+        web_user_pass = enc("ENCRYPTION_KEY", user_pass)
         print_data(1) = web_user_pass
         print_data(2) = enc(passwd, "000000")
         print_data(3) = enc(passwd, fav_line)
@@ -370,13 +376,23 @@ Module Module1
 
     Public Sub save_data()
         If new_user Then Exit Sub
-        write_note(file_pc, F_data.T_data.Rtf)
-        write_note(file_web, F_data.T_data_web.Rtf)
+        write_note(file_pc, rich_text(F_data.T_data))
+        write_note(file_web, rich_text(F_data.T_data_web))
         write_note(file_wap, F_data.T_wap.Text)
         write_note(file_pda, F_data.T_pda.Text)
         print_data(2) = enc(passwd, security_id)
         save_par_file()
     End Sub
+
+    ''' <summary>
+    ''' A rich text box's text with its formatting. Mono's RTF ends the last paragraph with \par,
+    ''' which reads back as one more line each time, so that one is dropped.
+    ''' </summary>
+    Private Function rich_text(ByVal box As RichTextBox) As String
+        Dim rtf As String = box.Rtf
+        If InStrRev(rtf, "\par") = 0 Then Return rtf
+        Return rtf.Remove(InStrRev(rtf, "\par") - 1, 4)
+    End Function
 
     ''' <summary>Every editor disabled and sent back, so that the next view raises only its own.</summary>
     Public Sub BACK_TRASP()

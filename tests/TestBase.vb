@@ -25,6 +25,7 @@ Public MustInherit Class TestBase
         security_id = "000000"
         password_validation_fail = ""
         cgQuestion = ""
+        web_user_pass = ""
     End Sub
 
     ''' <summary>Calls a form's Private handler as its event would.</summary>
@@ -32,13 +33,13 @@ Public MustInherit Class TestBase
         target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {If(sender, target), If(e, EventArgs.Empty)})
     End Sub
 
-    ''' <summary>A new account made as a new user makes it: login screen, then the question.</summary>
+    ''' <summary>A new account made as a new user makes it: Enter in the retyped password, then the question.</summary>
     Protected Sub NewAccount(ByVal user As String, ByVal pass As String, ByVal answer As String)
         set_variable()
         Forms.F_access.T_user.Text = user
         Forms.F_access.T_pass.Text = pass
         Forms.F_access.T_npass.Text = pass
-        Raise(Forms.F_access, "P_next_Click")
+        Raise(Forms.F_access, "T_npass_KeyPress1", Forms.F_access.T_npass, New KeyPressEventArgs(ChrW(13)))
         Forms.F_question.ListBox1.SelectedIndex = 1
         Forms.F_question.T_sec_ans.Text = answer
         Raise(Forms.F_question, "P_enter_Click_1")
