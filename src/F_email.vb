@@ -58,7 +58,7 @@ Partial Public Class F_email
 
    
     Private Sub F_email_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        FileOpen(1, "c:\controls.txt", OpenMode.Append)
+        FileOpen(1, Application.StartupPath & "\controls.txt", OpenMode.Append)
         For t = 0 To Me.Controls.Count - 1
             PrintLine(1, "F_msg_in(" & msg_ct & ") = " & Chr(34) & Me.Name & " " & Me.Controls(t).Name & Chr(34))
             PrintLine(1, "F_msg_out(" & msg_ct & ") = " & Chr(34) & "" & Chr(34))

@@ -203,8 +203,16 @@ Module Module1
         Return ""
     End Function
 
+    ''' <summary>
+    ''' A network is there when a network card other than the loopback is up. Mono's
+    ''' Network.IsAvailable counts the loopback too, so it is true even with no network.
+    ''' </summary>
     Public Sub checkInternet()
-        InternetOn = My.Computer.Network.IsAvailable
+        Dim card As System.Net.NetworkInformation.NetworkInterface
+        InternetOn = False
+        For Each card In System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
+            If card.OperationalStatus = System.Net.NetworkInformation.OperationalStatus.Up And card.NetworkInterfaceType <> System.Net.NetworkInformation.NetworkInterfaceType.Loopback Then InternetOn = True
+        Next
     End Sub
 
     ''' <summary>
