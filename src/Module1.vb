@@ -159,7 +159,7 @@ Module Module1
 
     ''' <summary>The lock message on the start screen; Timer3 then ends the program.</summary>
     Private Sub show_lock(ByVal until As String)
-        F_start.L_date_usage.Text = " This program is locked    No access allowed until " & until
+        F_start.L_date_usage.Text = F_start.L_date_usage.Text & " " & until
         F_start.L_date_usage.Visible = True
         F_start.Timer1.Enabled = False
         F_start.Timer3.Interval = 5000
@@ -184,7 +184,7 @@ Module Module1
         Dim y As String = Space(4)
         serial_key = ""
         If Not My.Computer.FileSystem.FileExists(file_ctrl) Then Return False
-        If FileLen(file_ctrl) < 2023 Then Return False
+        If FileLen(file_ctrl) < 2003 Then Return False
         FileOpen(2, file_ctrl, OpenMode.Binary)
         FileGet(2, y, 2000)
         If IsNumeric(y) AndAlso FileLen(file_ctrl) >= 2019 + Val(y) Then
@@ -291,7 +291,7 @@ Module Module1
     ''' </summary>
     Public Sub validation()
         If new_user Then
-            F_access.L_INFO_ICON.Text = "The two passwords differ." & vbCrLf & "Please type the password again"
+            F_access.L_INFO_ICON.Text = "Please type the same password" & vbCrLf & "in both boxes"
             Exit Sub
         End If
         If web_user_pass = print_data(1) Then
