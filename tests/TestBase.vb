@@ -26,6 +26,7 @@ Public MustInherit Class TestBase
         password_validation_fail = ""
         cgQuestion = ""
         web_user_pass = ""
+        licence_ok = False
     End Sub
 
     ''' <summary>Calls a form's Private handler as its event would.</summary>
