@@ -359,6 +359,9 @@ Module Module1
     ''' <summary>The four editors from their files, and the options as P_enter_Click applies them.</summary>
     Public Sub load_data()
         Dim text As String
+        ' Mono keeps an RTF's formatting only in a rich text box whose window is made.
+        F_data.T_data.Handle.ToString()
+        F_data.T_data_web.Handle.ToString()
         text = read_note(file_pc)
         If text = "" Then F_data.T_data.Clear() Else F_data.T_data.Rtf = text
         text = read_note(file_web)

@@ -114,4 +114,38 @@ Public Class AccountTests
         Assert.Equal("phone wombat", Forms.F_data.T_wap.Text)
         Assert.Equal("pda wombat" & vbCrLf & "second line", Forms.F_data.T_pda.Text)
     End Sub
+
+    <Fact>
+    Public Sub FormattedNotesKeepTheirFormattingAfterARestartAndASecondSave()
+        NewAccount("anna", "secret1", "Paris")
+        Raise(Forms.F_qanswer, "PictureBox1_Click")
+        For Each box As RichTextBox In {Forms.F_data.T_data, Forms.F_data.T_data_web}
+            box.Text = "PC apples 7"
+            box.SelectAll()
+            box.SelectionFont = New Font(box.Font.FontFamily, 14, FontStyle.Bold)
+        Next
+        Raise(Forms.F_data, "P_enter_Click")
+        Dispose()
+
+        Login("anna", "secret1")
+        AssertBold14()
+        Raise(Forms.F_data, "P_enter_Click")
+        Dispose()
+        For i As Integer = 1 To 3
+            Login("anna", "wrong")
+        Next
+        Forms.F_question.ListBox1.SelectedIndex = 1
+        Forms.F_question.T_sec_ans.Text = "Paris"
+        Raise(Forms.F_question, "P_enter_Click_1")
+        AssertBold14()
+    End Sub
+
+    Private Sub AssertBold14()
+        For Each box As RichTextBox In {Forms.F_data.T_data, Forms.F_data.T_data_web}
+            Assert.Equal("PC apples 7", box.Text)
+            box.SelectAll()
+            Assert.True(box.SelectionFont.Bold)
+            Assert.Equal(14, CInt(box.SelectionFont.Size))
+        Next
+    End Sub
 End Class
