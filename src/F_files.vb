@@ -85,7 +85,7 @@ Public Class F_files
     End Sub
     ''' <summary>
     ''' The grid records are processed before saving, so the saved file holds their updated state.
-    ''' Afterwards only Add is shown again.
+    ''' Afterwards only Add is shown again, with a licence.
     ''' </summary>
     Private Sub P_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_save.Click
         ' update state of the grid - process file records
@@ -94,7 +94,7 @@ Public Class F_files
         save_par_file()
         Me.P_save.Visible = False
         Me.P_restore.Visible = False
-        Me.P_add.Visible = True
+        Me.P_add.Visible = licence_ok
     End Sub
     ''' <summary>
     ''' After a restore, Save is shown so that the changed vault state can be written.
@@ -103,7 +103,7 @@ Public Class F_files
         ''  restore an individual file
         f_file_sorting_restore()
         Me.P_restore.Visible = False
-        Me.P_add.Visible = True
+        Me.P_add.Visible = licence_ok
         Me.P_save.Visible = True
     End Sub
     Private Sub P_add_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles P_add.MouseHover

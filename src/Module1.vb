@@ -286,8 +286,9 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' The login: web_user_pass against the account's. The third wrong try in a row locks the
-    ''' program for a day when that option is on, else asks the memorable question.
+    ''' The login: web_user_pass against the account's; the notes stay closed once the trial is over
+    ''' without a licence. The third wrong try in a row locks the program for a day when that option
+    ''' is on, else asks the memorable question.
     ''' </summary>
     Public Sub validation()
         If new_user Then
@@ -295,6 +296,10 @@ Module Module1
             Exit Sub
         End If
         If web_user_pass = print_data(1) Then
+            If enc_date < 1 And Not licence_ok Then
+                F_access.L_INFO_ICON.Text = "Licence expired"
+                Exit Sub
+            End If
             wrong_tries = 0
             log_login("OK")
             load_data()
@@ -328,8 +333,15 @@ Module Module1
         FileClose(9)
     End Sub
 
-    ''' <summary>The memorable question and answer against the account's; a match opens the notes.</summary>
+    ''' <summary>
+    ''' The memorable question and answer against the account's; a match opens the notes, as the
+    ''' login does.
+    ''' </summary>
     Public Sub validate_question()
+        If enc_date < 1 And Not licence_ok Then
+            F_question.L_INFO_ICON.Text = "Licence expired"
+            Exit Sub
+        End If
         If fav_line = dec(passwd, print_data(3)) And fav_ans = dec(passwd, print_data(4)) Then
             password_validation_fail = ""
             load_data()
@@ -502,10 +514,12 @@ Module Module1
         serial_calc = code_serial(F_licence.T_auth.Text)
     End Sub
 
+    ''' <summary>An accepted code into the activation file; the licence holds from now on.</summary>
     Public Sub update_authority_code()
         FileOpen(5, actv_file, OpenMode.Output)
         WriteLine(5, Trim(F_licence.T_auth.Text), "key=" & activation_key)
         FileClose(5)
+        licence_ok = True
     End Sub
 
     ''' <summary>The activation key of a prepaid code, made from the serial.</summary>

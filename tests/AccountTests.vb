@@ -40,6 +40,7 @@ Public Class AccountTests
 
         Dispose()
         set_variable()
+        validate_control()
         fav_line = "Name of first pet"
         fav_ans = "Rex"
         validate_question()

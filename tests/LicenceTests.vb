@@ -43,6 +43,33 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
+    Public Sub ExpiredTrialKeepsTheNotesClosedAfterAWrongCode()
+        NewAccount("anna", "secret1", "Paris")
+        TrialStartedDaysAgo(31)
+        StartProgram()
+        CountDown()
+        Forms.F_licence.T_auth.Text = "AB12CD34EF56GH78"
+        Raise(Forms.F_licence, "P_enter_Click")
+        Raise(Forms.F_licence, "Timer1_Tick")
+
+        Forms.F_access.T_user.Text = "anna"
+        Forms.F_access.T_pass.Text = "secret1"
+        Raise(Forms.F_access, "P_next_Click")
+        Assert.Equal("Licence expired", Forms.F_access.L_INFO_ICON.Text)
+        Assert.False(Forms.F_data.Visible)
+
+        Forms.F_access.T_pass.Text = "wrong"
+        For i As Integer = 1 To 3
+            Raise(Forms.F_access, "P_next_Click")
+        Next
+        Forms.F_question.ListBox1.SelectedIndex = 1
+        Forms.F_question.T_sec_ans.Text = "Paris"
+        Raise(Forms.F_question, "P_enter_Click_1")
+        Assert.Equal("Licence expired", Forms.F_question.L_INFO_ICON.Text)
+        Assert.False(Forms.F_data.Visible)
+    End Sub
+
+    <Fact>
     Public Sub DaysLeftAtTheTenAndOneDayEdges()
         NewAccount("anna", "secret1", "Paris")
         TrialStartedDaysAgo(19)

@@ -27,6 +27,7 @@ Public MustInherit Class TestBase
         cgQuestion = ""
         web_user_pass = ""
         licence_ok = False
+        enc_date = 0
     End Sub
 
     ''' <summary>Calls a form's Private handler as its event would.</summary>
@@ -49,6 +50,7 @@ Public MustInherit Class TestBase
     ''' <summary>A start of the program as far as the login screen, then a login.</summary>
     Protected Sub Login(ByVal user As String, ByVal pass As String)
         set_variable()
+        validate_control()
         Forms.F_access.T_user.Text = user
         Forms.F_access.T_pass.Text = pass
         Raise(Forms.F_access, "P_next_Click")

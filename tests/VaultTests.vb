@@ -98,9 +98,24 @@ Public Class VaultTests
         Assert.Equal(2, VaultFiles.Length)
 
         Restore(1)
+        Assert.True(Forms.F_files.P_add.Visible)
         Restore(0)
         Assert.Equal("first", IO.File.ReadAllText(first))
         Assert.Equal("second", IO.File.ReadAllText(second))
+    End Sub
+
+    <Fact>
+    Public Sub UnlicensedRestoreAndSaveLeaveAddHidden()
+        OpenFiles(True)
+        AddFile("a", "plan.txt", "secret plan")
+        Raise(Forms.F_files, "P_save_Click")
+        Restart()
+        Assert.False(Forms.F_files.P_add.Visible)
+
+        Restore(0)
+        Assert.False(Forms.F_files.P_add.Visible)
+        Raise(Forms.F_files, "P_save_Click")
+        Assert.False(Forms.F_files.P_add.Visible)
     End Sub
 
     <Fact>
