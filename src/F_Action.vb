@@ -13,6 +13,7 @@ Public Class F_Action
         ' choice may have left visible.
         F_action_c.L_security.Visible = False
         F_action_c.T_pda_sec.Visible = False
+        F_action_c.L2_mess.Visible = False
         F_action_c.L_go.Text = "Only press 'ACCEPT' if you really you want" & Chr(13) & Chr(10) & "remove all (WelsaNor) data "
         F_action_c.L_go.ForeColor = Color.Red
         F_action_c.L_go.Visible = True
@@ -23,10 +24,12 @@ Public Class F_Action
     End Sub
     Private Sub L_move_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L_move.Click
         F_action_c.L_go.Text = "Load your USB pen or Memory card"
+        F_action_c.L_go.ForeColor = Color.Blue
         F_action_c.L_go.Visible = True
         action_todo = "move"
         F_action_c.L_security.Visible = False
         F_action_c.T_pda_sec.Visible = False
+        F_action_c.L2_mess.Visible = False
         F_action_c.Show()
         Me.Hide()
         F_action_c.Refresh()
@@ -59,6 +62,7 @@ Public Class F_Action
         F_action_c.L2_mess.Visible = True
         F_action_c.L_security.Visible = True
         F_action_c.L1_mess.Visible = True
+        F_action_c.L_go.Visible = False
 
         Me.Hide()
         save_data()
@@ -94,6 +98,7 @@ Public Class F_Action
         F_action_c.L2_mess.Visible = True
         F_action_c.L_security.Visible = False
         F_action_c.T_pda_sec.Visible = True
+        F_action_c.L_go.Visible = False
         action_todo = "pda"
         save_data()
         Me.Hide()

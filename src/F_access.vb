@@ -106,8 +106,8 @@ Public Class F_access
         KeyAscii = Asc(EventArgs.KeyChar)
 
         ' KeyPress fires before the character is added to the box, so this length is the old text.
-        ' TextChanged then sets the final state, which makes NEXT appear from 3 characters.
-        P_next.Visible = Len(T_pass.Text) > 3
+        ' TextChanged then sets the final state; Enter adds none. NEXT shows from 3 characters.
+        P_next.Visible = Len(T_pass.Text) > 2
 
         ' Enter submits only when the username has at least 3 characters and the password is not
         ' empty.

@@ -395,7 +395,8 @@ Public Class F_data
             Timer2.Enabled = False
         End If
         ' The text box handlers only switch the timer off. Within this form, the fade is re-armed
-        ' here, by moving over the form itself.
+        ' here, by moving over the form itself, and counts from the last move.
+        Timer2.Enabled = False
         Timer2.Enabled = True
     End Sub
 

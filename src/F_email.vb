@@ -121,9 +121,16 @@ Partial Public Class F_email
     Private Sub T_from_KeyPress1(ByVal sender As Object, ByVal EventArgs2 As System.Windows.Forms.KeyPressEventArgs) Handles T_from.KeyPress
         KeyAscii = Asc(EventArgs2.KeyChar)
         If KeyAscii = 13 Then
-            Dim message As MailMessage = New MailMessage(T_from.Text, "support.personal@vendor.example", "Fatal Error", T_comments.Text)
-            Dim client As SmtpClient = New SmtpClient("post.vendor.example")
-            client.Send(message)
+            ' A sender that is no address, or a mail that can't be sent, is told here and the
+            ' program goes on.
+            Try
+                Dim message As MailMessage = New MailMessage(T_from.Text, "support.personal@vendor.example", "Fatal Error", T_comments.Text)
+                Dim client As SmtpClient = New SmtpClient("post.vendor.example")
+                client.Send(message)
+            Catch ex As Exception
+                L_INFO_ICON.Text = ex.Message
+                Exit Sub
+            End Try
             P_send.Visible = False
             Application.DoEvents()
             Me.Hide()

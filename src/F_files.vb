@@ -65,9 +65,9 @@ Public Class F_files
         L_info_icon.Text = " "
     End Sub
     Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
-        ' A row whose sixth cell starts with "A" leaves the buttons as they are. Any other
-        ' selection swaps Add for Restore. The grid needs at least six columns.
-        If Mid(DataGridView1.CurrentRow.Cells(5).Value, 1, 1) = "A" Then Exit Sub
+        ' No current row, or a row whose sixth cell starts with "A", leaves the buttons as they
+        ' are. Any other selection swaps Add for Restore. The grid needs at least six columns.
+        If DataGridView1.CurrentRow Is Nothing OrElse Mid(DataGridView1.CurrentRow.Cells(5).Value, 1, 1) = "A" Then Exit Sub
         Me.P_restore.Visible = True
         Me.P_add.Visible = False
     End Sub

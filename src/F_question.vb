@@ -120,6 +120,11 @@ Public Class F_question
     End Sub
     Private Sub P_enter_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles P_enter.Click
 
+        ' NEXT before a question is chosen saves and checks nothing.
+        If ListBox1.SelectedIndex < 0 Then
+            L_INFO_ICON.Text = F_msg(Me.Name & " ListBox1")
+            Exit Sub
+        End If
         ' An empty answer is not rejected here.
         fav_ans = T_sec_ans.Text
 

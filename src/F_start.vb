@@ -9,7 +9,7 @@ Public Class F_start
         If new_user = True Then Exit Sub
         Call validate_control()
 
-        Me.Opacity = 1
+        Me.Opacity = 0
         ' Timer1 ticks once after 100 ms, so 100 / 20 gives 5 ms steps of 0.05 opacity, about 20
         ' steps before Timer1 stops this timer.
         Me.Timer2.Interval = Timer1.Interval / 20 ' to adjust opacity steps with start time

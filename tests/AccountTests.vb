@@ -3,6 +3,11 @@ Public Class AccountTests
 
     <Fact>
     Public Sub NewAccountIsWrittenAndSummedUpThenContinueOpensTheNotes()
+        OpenQuestion("anna", "secret1")
+        Raise(Forms.F_question, "P_enter_Click_1")
+        Assert.False(IO.File.Exists(DataDir & "user.par"))
+        Assert.Equal("Pick a memorable question", Forms.F_question.L_INFO_ICON.Text)
+
         NewAccount("anna", "secret1", "Paris")
 
         Assert.True(IO.File.Exists(DataDir & "user.par"))

@@ -37,14 +37,19 @@ Public MustInherit Class TestBase
 
     ''' <summary>A new account made as a new user makes it: Enter in the retyped password, then the question.</summary>
     Protected Sub NewAccount(ByVal user As String, ByVal pass As String, ByVal answer As String)
+        OpenQuestion(user, pass)
+        Forms.F_question.ListBox1.SelectedIndex = 1
+        Forms.F_question.T_sec_ans.Text = answer
+        Raise(Forms.F_question, "P_enter_Click_1")
+    End Sub
+
+    ''' <summary>A new user's start as far as the memorable question.</summary>
+    Protected Sub OpenQuestion(ByVal user As String, ByVal pass As String)
         set_variable()
         Forms.F_access.T_user.Text = user
         Forms.F_access.T_pass.Text = pass
         Forms.F_access.T_npass.Text = pass
         Raise(Forms.F_access, "T_npass_KeyPress1", Forms.F_access.T_npass, New KeyPressEventArgs(ChrW(13)))
-        Forms.F_question.ListBox1.SelectedIndex = 1
-        Forms.F_question.T_sec_ans.Text = answer
-        Raise(Forms.F_question, "P_enter_Click_1")
     End Sub
 
     ''' <summary>A start of the program as far as the login screen, then a login.</summary>

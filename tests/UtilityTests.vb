@@ -156,5 +156,10 @@ Public Class UtilityTests
         Assert.False(Forms.F_email.P_send.Visible)
         Forms.F_email.T_from.Text = "a@b.examp"
         Assert.True(Forms.F_email.P_send.Visible)
+
+        Forms.F_email.T_from.Text = "anna"
+        Raise(Forms.F_email, "T_from_KeyPress1", Forms.F_email.T_from, New KeyPressEventArgs(ChrW(13)))
+        Assert.True(Forms.F_email.Visible)
+        Assert.Contains("e-mail address", Forms.F_email.L_INFO_ICON.Text)
     End Sub
 End Class
