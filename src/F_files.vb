@@ -11,7 +11,7 @@ Public Class F_files
     ''' <summary>
     ''' The dialog result is not checked here. Adding happens in the FileOk handler.
     ''' </summary>
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_add.Click
+    Private Sub P_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_add.Click
         ''Add file  and upload
         OpenFileDialog1.ShowDialog()
     End Sub

@@ -202,7 +202,7 @@ Public Class F_licence
         L_INFO_ICON.Text = ""
     End Sub
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L_show.Click
+    Private Sub L_show_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L_show.Click
         If L_show.Text = "Show Serial Code" Then
             L_serial.Text = " Serial Code" + Environment.NewLine + serial_key_dash
             L_show.Text = "Show Activation Key"

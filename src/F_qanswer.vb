@@ -3,7 +3,7 @@ Public Class F_qanswer
 
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_enter.Click
+    Private Sub P_enter_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P_enter.Click
         ' Loads the stored data before the data view is enabled and focused.
         load_data()
         BACK_TRASP()

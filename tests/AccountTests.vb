@@ -17,7 +17,7 @@ Public Class AccountTests
         Assert.Equal("Place of birth", Forms.F_qanswer.L_1.Text)
         Assert.Equal("Paris", Forms.F_qanswer.L_2.Text)
 
-        Raise(Forms.F_qanswer, "PictureBox1_Click")
+        Raise(Forms.F_qanswer, "P_enter_Click_1")
         Assert.True(Forms.F_data.Visible)
     End Sub
 
@@ -103,7 +103,7 @@ Public Class AccountTests
     <Fact>
     Public Sub NotesOfEveryViewAreSavedEncryptedAndBackAfterARestart()
         NewAccount("anna", "secret1", "Paris")
-        Raise(Forms.F_qanswer, "PictureBox1_Click")
+        Raise(Forms.F_qanswer, "P_enter_Click_1")
         Forms.F_data.T_data.Text = "computer wombat, with ""quotes"""
         Forms.F_data.T_data_web.Text = "web wombat"
         Forms.F_data.T_wap.Text = "phone wombat"
@@ -124,7 +124,7 @@ Public Class AccountTests
     <Fact>
     Public Sub FormattedNotesKeepTheirFormattingAfterARestartAndASecondSave()
         NewAccount("anna", "secret1", "Paris")
-        Raise(Forms.F_qanswer, "PictureBox1_Click")
+        Raise(Forms.F_qanswer, "P_enter_Click_1")
         For Each box As RichTextBox In {Forms.F_data.T_data, Forms.F_data.T_data_web}
             box.Text = "PC apples 7"
             box.SelectAll()

@@ -140,9 +140,9 @@ Public Class LicenceTests
 
         Assert.True(Forms.F_licence.Visible)
         Assert.Matches("^ Serial Code\r?\n\w{4}-\w{4}-\w{4}-\w{4}$", Forms.F_licence.L_serial.Text)
-        Raise(Forms.F_licence, "Label2_Click")
+        Raise(Forms.F_licence, "L_show_Click")
         Assert.StartsWith(" Activation Key", Forms.F_licence.L_serial.Text)
-        Raise(Forms.F_licence, "Label2_Click")
+        Raise(Forms.F_licence, "L_show_Click")
         Assert.Contains(serial_key_dash, Forms.F_licence.L_serial.Text)
         Raise(Forms.F_licence, "L_serial_Click")
         Assert.Equal(serial_key, Clipboard.GetText())

@@ -12,7 +12,7 @@ Public Class OptionsTests
 
     Private Sub NewAccountWithOptions(ByVal ParamArray boxes() As CheckBox)
         NewAccount("anna", "secret1", "Paris")
-        Raise(Forms.F_qanswer, "PictureBox1_Click")
+        Raise(Forms.F_qanswer, "P_enter_Click_1")
         OpenOptions()
         For Each box As CheckBox In boxes
             box.Checked = True

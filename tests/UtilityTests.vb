@@ -16,7 +16,7 @@ Public Class UtilityTests
 
     Private Sub OpenUtilities()
         NewAccount("anna", "secret1", "Paris")
-        Raise(Forms.F_qanswer, "PictureBox1_Click")
+        Raise(Forms.F_qanswer, "P_enter_Click_1")
         Forms.F_data.T_data.Text = "computer wombat"
         Forms.F_data.T_data_web.Text = "web wombat"
         Forms.F_data.T_wap.Text = "phone wombat"

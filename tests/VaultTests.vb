@@ -5,7 +5,7 @@ Public Class VaultTests
 
     Private Sub OpenFiles(ByVal licensed As Boolean)
         NewAccount("anna", "secret1", "Paris")
-        Raise(Forms.F_qanswer, "PictureBox1_Click")
+        Raise(Forms.F_qanswer, "P_enter_Click_1")
         licence_ok = licensed
         Raise(Forms.F_data, "PictureBox2_Click")
     End Sub
