@@ -101,9 +101,9 @@ Public Class F_access
         P_next.Image = My.Resources.NextRUp
     End Sub
 
-    Private Sub T_pass_KeyPress1(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.KeyPressEventArgs) Handles T_pass.KeyPress
+    Private Sub T_pass_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles T_pass.KeyPress
 
-        KeyAscii = Asc(EventArgs.KeyChar)
+        KeyAscii = Asc(e.KeyChar)
 
         ' KeyPress fires before the character is added to the box, so this length is the old text.
         ' TextChanged then sets the final state; Enter adds none. NEXT shows from 3 characters.
@@ -126,9 +126,9 @@ Public Class F_access
         End If
 
         ' A KeyAscii of 0 suppresses the key.
-        EventArgs.KeyChar = Chr(KeyAscii)
+        e.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then
-            EventArgs.Handled = True
+            e.Handled = True
         End If
 
         ' A keystroke restores full opacity but leaves the fade timer off. Only mouse movement
@@ -157,9 +157,9 @@ Public Class F_access
         P_next.Visible = Len(T_pass.Text) > 2
     End Sub
 
-    Private Sub T_npass_KeyPress1(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.KeyPressEventArgs) Handles T_npass.KeyPress
+    Private Sub T_npass_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles T_npass.KeyPress
 
-        KeyAscii = Asc(EventArgs.KeyChar)
+        KeyAscii = Asc(e.KeyChar)
 
         P_next.Visible = Len(T_npass.Text) > 2
 
@@ -178,9 +178,9 @@ Public Class F_access
 
         End If
 
-        EventArgs.KeyChar = Chr(KeyAscii)
+        e.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then
-            EventArgs.Handled = True
+            e.Handled = True
         End If
 
         If Opacity50 Then
@@ -207,18 +207,18 @@ Public Class F_access
     ''' <summary>
     ''' Enter moves focus to the password box instead of submitting.
     ''' </summary>
-    Private Sub T_user_KeyPress1(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.KeyPressEventArgs) Handles T_user.KeyPress
+    Private Sub T_user_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles T_user.KeyPress
 
 
-        KeyAscii = Asc(EventArgs.KeyChar)
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii = 13 Then
 
             T_pass.Focus()
         End If
 
-        EventArgs.KeyChar = Chr(KeyAscii)
+        e.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then
-            EventArgs.Handled = True
+            e.Handled = True
         End If
 
         If Opacity50 Then

@@ -5,7 +5,7 @@ Imports System.Net.Mail
 Partial Public Class F_email
 
 
-    Private Sub T_from_KeyPress(ByVal sender As Object, ByVal EventArgs2 As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub T_from_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
     End Sub
 
  
@@ -118,8 +118,8 @@ Partial Public Class F_email
     End Sub
 
 
-    Private Sub T_from_KeyPress1(ByVal sender As Object, ByVal EventArgs2 As System.Windows.Forms.KeyPressEventArgs) Handles T_from.KeyPress
-        KeyAscii = Asc(EventArgs2.KeyChar)
+    Private Sub T_from_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles T_from.KeyPress
+        KeyAscii = Asc(e.KeyChar)
         If KeyAscii = 13 Then
             ' A sender that is no address, or a mail that can't be sent, is told here and the
             ' program goes on.

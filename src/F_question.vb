@@ -46,9 +46,9 @@ Public Class F_question
         End
 
     End Sub
-    Private Sub T_sec_ans_KeyPress(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.KeyPressEventArgs) Handles T_sec_ans.KeyPress
+    Private Sub T_sec_ans_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles T_sec_ans.KeyPress
 
-        KeyAscii = Asc(EventArgs.KeyChar)
+        KeyAscii = Asc(e.KeyChar)
 
         If Len(T_sec_ans.Text) > 0 Then
         Else
