@@ -14,7 +14,7 @@ Public Class F_Action
         F_action_c.L_security.Visible = False
         F_action_c.T_pda_sec.Visible = False
         F_action_c.L2_mess.Visible = False
-        F_action_c.L_go.Text = "Only press 'ACCEPT' if you really you want" & Chr(13) & Chr(10) & "remove all (WelsaNor) data "
+        F_action_c.L_go.Text = "Only press 'ACCEPT' if you really you want" & vbCrLf & "remove all (WelsaNor) data "
         F_action_c.L_go.ForeColor = Color.Red
         F_action_c.L_go.Visible = True
         ' action_todo tells F_action_c which operation to run once the user confirms.
@@ -50,10 +50,7 @@ Public Class F_Action
         ' as seconds, hours, minutes (14:05:37 gives "371405"), and later uploads reuse it, so the
         ' user always sees the same code.
         If (security_id = "000000") Then
-            dateTime = Format(Now, "ssHHmm")
-            security_id = dateTime ' present time: seconds, hours, minutes
-        Else
-            dateTime = security_id
+            security_id = Format(Now, "ssHHmm") ' present time: seconds, hours, minutes
         End If
 
         F_action_c.L1_mess.Text = ""
@@ -72,7 +69,7 @@ Public Class F_Action
 
     Private Sub L_pda_move_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L_pda_move.Click
         Dim pda_sec As String = ""
-        file_info = Application.StartupPath & "\data" & "\loc.inf"
+        file_info = Application.StartupPath & "\data\loc.inf"
         FileOpen(5, file_info, OpenMode.Input)
         ' loc.inf is read field by field in a fixed order: the first 13 values are skipped, the
         ' 14th goes to file_syc_dir and the 15th is the stored PDA code. Adding or reordering

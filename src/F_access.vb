@@ -272,8 +272,8 @@ Public Class F_access
     Private Sub F_access_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
         If mouseAct Then
-            Me.Left = CInt(Me.Left - (mouseX - e.X))
-            Me.Top = CInt(Me.Top - (mouseY - e.Y))
+            Me.Left = Me.Left - (mouseX - e.X)
+            Me.Top = Me.Top - (mouseY - e.Y)
         End If
 
         If Opacity50 Then

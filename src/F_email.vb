@@ -166,8 +166,8 @@ Partial Public Class F_email
     
     Private Sub F_email_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If mouseAct Then
-            Me.Left = CInt(Me.Left - (mouseX - e.X))
-            Me.Top = CInt(Me.Top - (mouseY - e.Y))
+            Me.Left = Me.Left - (mouseX - e.X)
+            Me.Top = Me.Top - (mouseY - e.Y)
         End If
     End Sub
 

@@ -27,10 +27,9 @@ Public Class F_licence
         PictureBox1.Visible = False
         ' L_serial may hold either the serial code or the activation key, depending on the toggle
         ' below.
-        Dim tempserial As String = L_serial.Text
         Me.Hide()
         F_email.Show()
-        F_email.L_serial.Text = tempserial
+        F_email.L_serial.Text = L_serial.Text
         F_email.Refresh()
 
     End Sub

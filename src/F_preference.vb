@@ -47,10 +47,10 @@ Public Class F_preference
         pref_next_date = "False"
 
         If CB_online.Checked = True Then
-            pref_online = "True" : 
+            pref_online = "True"
         End If
         If CB_PDa.Checked = True Then
-            pref_pda = "True" : 
+            pref_pda = "True"
         End If
         If CB_WAP.Checked = True Then
             pref_wap = "True"

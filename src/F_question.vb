@@ -50,10 +50,6 @@ Public Class F_question
 
         KeyAscii = Asc(e.KeyChar)
 
-        If Len(T_sec_ans.Text) > 0 Then
-        Else
-        End If
-
         ' Enter (13) runs the same steps as the P_enter click; keep the two in step.
         If KeyAscii = 13 Then
 
@@ -63,12 +59,8 @@ Public Class F_question
 
                 ' The question goes to print_data(3) and the answer to print_data(4), both
                 ' encrypted with passwd before save_par_file runs.
-                data_in = fav_line
-                data_out = enc(passwd, data_in)
-                print_data(3) = data_out
-                data_in = fav_ans
-                data_out = enc(passwd, data_in)
-                print_data(4) = data_out
+                print_data(3) = enc(passwd, fav_line)
+                print_data(4) = enc(passwd, fav_ans)
                 save_par_file()
                 load_data()
                 f_preference_last_prog = ""
@@ -130,12 +122,8 @@ Public Class F_question
 
         If cgQuestion = "yes" Then
 
-            data_in = fav_line
-            data_out = enc(passwd, data_in)
-            print_data(3) = data_out
-            data_in = fav_ans
-            data_out = enc(passwd, data_in)
-            print_data(4) = data_out
+            print_data(3) = enc(passwd, fav_line)
+            print_data(4) = enc(passwd, fav_ans)
             save_par_file()
             load_data()
             f_preference_last_prog = ""

@@ -45,8 +45,6 @@ Module Module1
     Public passwd As String = ""
     Public InternetOn As Boolean
     Public print_data(266) As String
-    Public data_in As String = ""
-    Public data_out As String = ""
     Public fav_line As String = ""
     Public fav_ans As String = ""
     Public cgQuestion As String = ""
@@ -64,7 +62,6 @@ Module Module1
     ' utilities
     Public action_todo As String = ""
     Public security_id As String = "000000"
-    Public dateTime As String = ""
 
     ' hover help: F_msg_in(n) is "form control", F_msg_out(n) its text, msg_ct how many there are
     Public F_msg_in(100) As String
